@@ -1,0 +1,152 @@
+-- Catalog WIC: the tables, views and keys that the library's adapters and helpers use.
+
+CREATE TABLE [dbo].[LocalAgency] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [FFLocalAgencyID] SMALLINT NOT NULL,
+    [ContactTitle] VARCHAR(30) NULL,
+    [Name] VARCHAR(50) NOT NULL,
+    [RetailCoordinator] VARCHAR(40) NULL,
+    [EmailAddress] VARCHAR(50) NULL,
+    [BusinessAreaCode] CHAR(3) NULL,
+    [BusinessPhoneNr] CHAR(7) NULL,
+    [BusinessPhoneExt] CHAR(5) NULL,
+    [FaxAreaCode] CHAR(3) NULL,
+    [FaxPhoneNumber] CHAR(7) NULL,
+    [ContactNm] VARCHAR(40) NULL,
+    [BFPCIn] BIT NULL,
+    [AttentionNm] VARCHAR(40) NULL,
+    [StreetAddrLine1] VARCHAR(30) NULL,
+    [StreetAddrLine2] VARCHAR(30) NULL,
+    [POBox] VARCHAR(10) NULL,
+    [Suite] CHAR(5) NULL,
+    [City] VARCHAR(30) NOT NULL,
+    [State] CHAR(2) NOT NULL,
+    [ZipCode] CHAR(5) NOT NULL,
+    [ZipPlus4] CHAR(4) NULL,
+    [CountyNm] VARCHAR(13) NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Clinic] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [LA_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_Clinic_LocalAgency] REFERENCES [LocalAgency] ([ID]),
+    [FFClinicID] INT NOT NULL,
+    [FFLocalAgencyID] SMALLINT NOT NULL,
+    [Name] VARCHAR(50) NOT NULL,
+    [EmailAddress] VARCHAR(50) NULL,
+    [FaxAreaCode] CHAR(3) NULL,
+    [FaxPhoneNumber] CHAR(7) NULL,
+    [StatusEffectiveDt] DATETIMEOFFSET NOT NULL,
+    [StatusEndDt] DATETIMEOFFSET NULL,
+    [AttentionNm] VARCHAR(40) NULL,
+    [DisconnectedClinicIn] BIT NULL,
+    [InventoryPointIn] BIT NULL,
+    [AutoDialerIn] BIT NOT NULL,
+    [ADMissedApptIn] BIT NOT NULL,
+    [ADFutureApptIn] BIT NOT NULL,
+    [ADDaysNr] TINYINT NULL,
+    [ScalesUsedCd] CHAR(4) NULL,
+    [AltitudeCd] CHAR(4) NULL,
+    [PhysicalStreetAddrLine1] VARCHAR(30) NULL,
+    [PhysicalStreetAddrLine2] VARCHAR(30) NULL,
+    [PhysicalSuite] CHAR(5) NULL,
+    [PhysicalCity] VARCHAR(30) NULL,
+    [PhysicalState] CHAR(2) NULL,
+    [PhysicalZipCode] CHAR(5) NULL,
+    [PhysicalZipPlus4] CHAR(4) NULL,
+    [PhysicalCountyNm] VARCHAR(13) NULL,
+    [NDTComputerNm] VARCHAR(100) NULL,
+    [NDTInstanceNm] VARCHAR(100) NULL,
+    [AllowLogonIn] BIT NOT NULL,
+    [NDTLastSyncDate] DATETIMEOFFSET NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [ScheduleIntervalNr] SMALLINT NULL,
+    [FiIssuedNr] INT NULL,
+    [SeparateSnapshotIn] BIT NOT NULL,
+    [AuthorizationKey] CHAR(4) NULL,
+    [PhoneAreaCode] CHAR(3) NULL,
+    [PhoneNr] CHAR(7) NULL,
+    [PhoneExt] CHAR(5) NULL,
+    [EBTStartDt] DATETIMEOFFSET NULL
+);
+
+CREATE TABLE [dbo].[BroadcastMessage] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Title] VARCHAR(40) NOT NULL,
+    [Body] VARCHAR(8000) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [StartDtTm] DATETIMEOFFSET NOT NULL,
+    [EndDtTm] DATETIMEOFFSET NULL
+);
+
+CREATE TABLE [dbo].[CodeType] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [ShortDc] VARCHAR(25) NOT NULL,
+    [LongDc] VARCHAR(50) NULL,
+    [CanEditCd] CHAR(4) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Code] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [CT_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_CodeType_Code] REFERENCES [CodeType] ([ID]),
+    [AssignedCd] CHAR(4) NOT NULL,
+    [DisplaySeqNr] SMALLINT NULL,
+    [CanEditIn] BIT NOT NULL,
+    [LongDc] VARCHAR(50) NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[CodeForeignLanguage] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Code_ID] UNIQUEIDENTIFIER NOT NULL REFERENCES [Code] ([ID]),
+    [OutputLanguageCd] CHAR(4) NOT NULL,
+    [LongDC] VARCHAR(50) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [Insertdt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Message] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Title] VARCHAR(40) NOT NULL,
+    [CategoryCd] CHAR(4) NOT NULL,
+    [HighPriorityIn] BIT NOT NULL,
+    [PostedDt] DATETIMEOFFSET NOT NULL,
+    [ExpirationDt] DATETIMEOFFSET NULL,
+    [Body] VARCHAR(1000) NOT NULL,
+    [BusinessServiceCd] CHAR(4) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[SignatureImage] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [BFam_ID] UNIQUEIDENTIFIER NOT NULL,
+    [CapturedImage] VARBINARY(MAX) NULL,
+    [SPP_ID] UNIQUEIDENTIFIER NULL,
+    [UserText] VARCHAR(MAX) NULL,
+    [NoSignatureReasonCd] CHAR(4) NULL,
+    [PersonType] VARCHAR(25) NULL,
+    [InsertStfpId] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [CaptureDt] DATETIMEOFFSET NULL
+);

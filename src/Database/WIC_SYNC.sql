@@ -1,0 +1,1 @@
+-- Catalog WIC_SYNC: the synchronization tables that the library's adapters and helpers use.
