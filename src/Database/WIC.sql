@@ -150,3 +150,28 @@ CREATE TABLE [dbo].[SignatureImage] (
     [InsertDt] DATETIME NOT NULL,
     [CaptureDt] DATETIMEOFFSET NULL
 );
+
+CREATE TABLE [dbo].[FamilyClinic] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Cln_ID] UNIQUEIDENTIFIER NOT NULL REFERENCES [Clinic] ([ID]),
+    [BFam_ID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [EffectiveDt] DATETIMEOFFSET NOT NULL,
+    [EndDt] DATETIMEOFFSET NULL
+);
+
+-- The last FI number handed out; usp_GetFINumbers reserves the numbers after it.
+CREATE TABLE [dbo].[FINumber] (
+    [LastFINr] INT NOT NULL
+);
+
+-- The staff persons whose logins are cached at an agency, or at one of its clinics.
+CREATE TABLE [dbo].[StaffPersonCache] (
+    [Stfp_ID] UNIQUEIDENTIFIER NOT NULL,
+    [LA_ID] UNIQUEIDENTIFIER NOT NULL REFERENCES [LocalAgency] ([ID]),
+    [Cln_ID] UNIQUEIDENTIFIER NULL REFERENCES [Clinic] ([ID]),
+    [CachedDt] DATETIME NOT NULL
+);

@@ -12,7 +12,7 @@ Public MustInherit Class StoredProcedure
 
     ''' <summary>The procedure called <c>usp_X</c>, <c>dbo.usp_X</c> or <c>[dbo].[usp_X]</c>; Nothing if there is none.</summary>
     Public Shared Function Find(name As String) As StoredProcedure
-        Dim bare As String = name.Replace("[", "").Replace("]", "")
+        Dim bare As String = name.Replace("[", "").Replace("]", "").Trim()
         bare = bare.Substring(bare.LastIndexOf("."c) + 1)
         Dim procedure As StoredProcedure = Nothing
         Procedures.TryGetValue(bare, procedure)

@@ -46,7 +46,7 @@ Public NotInheritable Class TSqlTranslator
         Dim result As List(Of TranslatedStatement) = Translate(script)
         For Each statement As TranslatedStatement In result
             Dim sql As String = Regex.Replace(statement.Sql, "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
-            sql = Regex.Replace(sql, "\bINT\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", "INTEGER", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "\b(SMALL|TINY|BIG)?INT\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", "INTEGER", RegexOptions.IgnoreCase)
             If Regex.IsMatch(sql, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase) Then
                 sql = Regex.Replace(sql, "\b(UNIQUEIDENTIFIER|N?VARCHAR(\s*\(\s*\d+\s*\))?|N?CHAR(\s*\(\s*\d+\s*\))?|N?TEXT)(?=[\s,)])", "$1 COLLATE NOCASE", RegexOptions.IgnoreCase)
             End If
