@@ -175,3 +175,80 @@ CREATE TABLE [dbo].[StaffPersonCache] (
     [Cln_ID] UNIQUEIDENTIFIER NULL REFERENCES [Clinic] ([ID]),
     [CachedDt] DATETIME NOT NULL
 );
+
+CREATE TABLE [dbo].[State] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [StateAbbreviation] CHAR(2) NOT NULL,
+    [Name] VARCHAR(50) NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Zipcode] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [ZIPCODE] INT NOT NULL,
+    [State_ID] UNIQUEIDENTIFIER NOT NULL,
+    [County_ID] UNIQUEIDENTIFIER NOT NULL,
+    [City_ID] UNIQUEIDENTIFIER NULL,
+    [Status] CHAR(1) NOT NULL
+);
+
+CREATE TABLE [dbo].[UIOutputTemplate] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Name] VARCHAR(50) NOT NULL,
+    [CSListingCd] CHAR(4) NOT NULL,
+    [Body] VARCHAR(MAX) NULL,
+    [DisplaySeqNr] TINYINT NULL,
+    [CanEditIn] BIT NOT NULL,
+    [UIOutputKey] TINYINT NOT NULL,
+    [RootReportIn] BIT NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[UIOutputImage] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [ImageTypeCd] CHAR(4) NOT NULL,
+    [OutputImage] VARBINARY(MAX) NOT NULL,
+    [InsertStfpId] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[SystemParameter] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Name] VARCHAR(50) NOT NULL,
+    [IntegerValue] INT NULL,
+    [DecimalValue] DECIMAL(9,2) NULL,
+    [CharacterValue] VARCHAR(100) NULL,
+    [PairMax] DECIMAL(9,2) NULL,
+    [PairMin] DECIMAL(9,2) NULL,
+    [Description] VARCHAR(250) NULL,
+    [CanEditIn] BIT NOT NULL,
+    [ParameterTypeCd] CHAR(4) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[PeerGroup] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [PeerGroupNumber] TINYINT NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Error] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [PublicErrorCd] INT NOT NULL,
+    [PublicErrorDc] VARCHAR(250) NOT NULL,
+    [Resolution] VARCHAR(500) NULL,
+    [MessageBoxType] BIGINT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
