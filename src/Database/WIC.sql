@@ -252,3 +252,111 @@ CREATE TABLE [dbo].[Error] (
     [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
     [InsertDt] DATETIME NOT NULL
 );
+
+CREATE TABLE [dbo].[StaffPerson] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [UserID] VARCHAR(255) NOT NULL,
+    [FirstName] VARCHAR(30) NOT NULL,
+    [MiddleInitial] CHAR(1) NULL,
+    [LastName] VARCHAR(30) NOT NULL,
+    [LastNameSuffix] VARCHAR(4) NULL,
+    [EmailAddress] VARCHAR(50) NULL,
+    [JobTitleCd] CHAR(4) NULL,
+    [StaffTypeCd] CHAR(4) NULL,
+    [EncrAppPassword] VARCHAR(100) NOT NULL,
+    [PWLockedIn] BIT NOT NULL,
+    [LogonAttemptsNr] SMALLINT NOT NULL,
+    [PrevPassword1] VARCHAR(100) NULL,
+    [PrevPassword2] VARCHAR(100) NULL,
+    [PrevPassword3] VARCHAR(100) NULL,
+    [PWResetIn] BIT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [CacheNr] TINYINT NOT NULL,
+    [UpdateStfpId] UNIQUEIDENTIFIER NULL,
+    [PWExpirationDt] DATETIMEOFFSET NOT NULL,
+    [LastLogonDt] DATETIMEOFFSET NOT NULL,
+    [LastPWChgDt] DATETIMEOFFSET NULL,
+    [UpdateDt] DATETIMEOFFSET NULL
+);
+
+CREATE TABLE [dbo].[Role] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Name] VARCHAR(50) NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[Unit] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Name] VARCHAR(50) NOT NULL,
+    [BusinessServiceCd] CHAR(4) NOT NULL,
+    [TodayIn] BIT NOT NULL,
+    [DisconnectedIn] BIT NOT NULL,
+    [TaskIn] BIT NOT NULL,
+    [StateIn] BIT NULL,
+    [LAIn] BIT NULL,
+    [ClinicIn] BIT NULL,
+    [DisplaySeqNr] TINYINT NOT NULL,
+    [ParameterName] VARCHAR(100) NULL,
+    [ParameterValue] VARCHAR(50) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[UnitPermission] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Unit_ID] UNIQUEIDENTIFIER NULL REFERENCES [Unit] ([ID]),
+    [Role_ID] UNIQUEIDENTIFIER NULL CONSTRAINT [FK_UnitPermission_Role] REFERENCES [Role] ([ID]),
+    [StateNewIn] BIT NULL,
+    [StateEditIn] BIT NULL,
+    [StateEditTodayIn] BIT NULL,
+    [StateDeleteIn] BIT NULL,
+    [StateDeleteTodayIn] BIT NULL,
+    [StateViewIn] BIT NULL,
+    [StateExecuteIn] BIT NULL,
+    [LANewIn] BIT NULL,
+    [LAEditIn] BIT NULL,
+    [LAEditTodayIn] BIT NULL,
+    [LADeleteIn] BIT NULL,
+    [LADeleteTodayIn] BIT NULL,
+    [LAViewIn] BIT NULL,
+    [LAExecuteIn] BIT NULL,
+    [ClinicNewIn] BIT NULL,
+    [ClinicEditIn] BIT NULL,
+    [ClinicEditTodayIn] BIT NULL,
+    [ClinicDeleteIn] BIT NULL,
+    [ClinicDeleteTodayIn] BIT NULL,
+    [ClinicViewIn] BIT NULL,
+    [ClinicExecuteIn] BIT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+-- A staff person working at a clinic, and the roles they hold there.
+CREATE TABLE [dbo].[ClinicStaff] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Cln_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_Clinic_ClinicStaff] REFERENCES [Clinic] ([ID]),
+    [StfP_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_StaffPerson_ClinicStaff] REFERENCES [StaffPerson] ([ID]),
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[ClinicStaffRole] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [ClnStfp_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_ClinicStaffRole_ClinicStaff] REFERENCES [ClinicStaff] ([ID]),
+    [Role_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_ClinicStaffRole_Role] REFERENCES [Role] ([ID]),
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
