@@ -527,6 +527,30 @@ Partial Public Class UserDataset
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub StaffPersonRowChangeEventHandler(ByVal sender As Object, ByVal e As StaffPersonRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ClinicStaffRowChangeEventHandler(ByVal sender As Object, ByVal e As ClinicStaffRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ClinicStaffRoleRowChangeEventHandler(ByVal sender As Object, ByVal e As ClinicStaffRoleRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub UserClinicsRowChangeEventHandler(ByVal sender As Object, ByVal e As UserClinicsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub BFPCRowChangeEventHandler(ByVal sender As Object, ByVal e As BFPCRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AvailableRoleRowChangeEventHandler(ByVal sender As Object, ByVal e As AvailableRoleRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AvailableRoleUnitRowChangeEventHandler(ByVal sender As Object, ByVal e As AvailableRoleUnitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub BFPCDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As BFPCDetailRowChangeEvent)
+    
     Public Function GetUserDataset(ByVal id As Guid) As DataSet
         Dim staffpersonTableAdapter As UserDatasetTableAdapters.StaffPersonTableAdapter = New UserDatasetTableAdapters.StaffPersonTableAdapter
         staffpersonTableAdapter.GetUser(Me.StaffPerson, id)

@@ -360,3 +360,36 @@ CREATE TABLE [dbo].[ClinicStaffRole] (
     [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
     [ModifyDt] DATETIME NOT NULL
 );
+
+CREATE TABLE [dbo].[BFPeerCounselor] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Stfp_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_BFPeerCounselor_StaffPerson] REFERENCES [StaffPerson] ([ID]),
+    [RecordedDt] DATETIMEOFFSET NOT NULL,
+    [LanguageCd] CHAR(4) NULL,
+    [EducationLevelCd] CHAR(4) NULL,
+    [BreastFeedingEdCd] CHAR(4) NULL,
+    [PrimaryAreaCode] CHAR(3) NULL,
+    [PrimaryPhoneNr] CHAR(7) NULL,
+    [PrimaryPhoneTypeCd] CHAR(4) NULL,
+    [AlternateAreaCode] CHAR(3) NULL,
+    [AlternatePhoneNr] CHAR(7) NULL,
+    [AlternatePhoneTypeCd] CHAR(4) NULL,
+    [City] VARCHAR(30) NULL,
+    [ZipCode] CHAR(5) NOT NULL,
+    [Notes] VARCHAR(200) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[BFPeerCounselorDetail] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [BFPeerCounselor_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_BFPeerCounselorDetail_BFPeerCounselor] REFERENCES [BFPeerCounselor] ([ID]),
+    [EffectiveDt] DATETIMEOFFSET NULL,
+    [DeactivationDt] DATETIMEOFFSET NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
