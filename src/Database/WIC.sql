@@ -393,3 +393,60 @@ CREATE TABLE [dbo].[BFPeerCounselorDetail] (
     [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
     [ModifyDt] DATETIME NOT NULL
 );
+
+CREATE TABLE [dbo].[FoodRule] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Name] VARCHAR(50) NOT NULL,
+    [MaxConstraintNr] DECIMAL(9,5) NOT NULL,
+    [Partial2ConstraintNr] DECIMAL(9,5) NOT NULL,
+    [Partial1ConstraintNr] DECIMAL(9,5) NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[FoodRuleProd] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [FDR_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_RXRule_RXRuleProd] REFERENCES [FoodRule] ([ID]),
+    [Prod_ID] UNIQUEIDENTIFIER NOT NULL,
+    [NutritionalEqNr] DECIMAL(9,5) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[ParticipantProfile] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [ParticipantTypeCd] CHAR(4) NOT NULL,
+    [BFExclusiveIn] BIT NOT NULL,
+    [SpecialDietIn] BIT NOT NULL,
+    [HomelessIn] BIT NOT NULL,
+    [MultiplesIn] BIT NOT NULL,
+    [MinAgeMoNr] TINYINT NULL,
+    [MaxAgeMoNr] TINYINT NULL,
+    [FoodPackageSwitchIn] BIT NOT NULL,
+    [MRx_ID] UNIQUEIDENTIFIER NULL,
+    [Status] CHAR(1) NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[FoodRulePartProfile] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [FDR_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_FoodRulePartProfile_FoodRule] REFERENCES [FoodRule] ([ID]),
+    [PPro_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_FoodRulePartProfile_PartProfile] REFERENCES [ParticipantProfile] ([ID]),
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[ProductCategory] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [FC_ID] UNIQUEIDENTIFIER NOT NULL,
+    [Name] VARCHAR(50) NOT NULL,
+    [SubCategoryNr] SMALLINT NOT NULL,
+    [CategoryNr] TINYINT NOT NULL
+);
