@@ -450,3 +450,14 @@ CREATE TABLE [dbo].[ProductCategory] (
     [SubCategoryNr] SMALLINT NOT NULL,
     [CategoryNr] TINYINT NOT NULL
 );
+
+-- The log entries that batch jobs write; SortOrder is a rowversion.
+CREATE TABLE [dbo].[BatchLog] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [BatchCd] VARCHAR(50) NOT NULL,
+    [RecordCd] VARCHAR(50) NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [Detail] VARCHAR(500) NULL,
+    [SortOrder] ROWVERSION,
+    [GroupId] UNIQUEIDENTIFIER NULL
+);

@@ -66,3 +66,17 @@ CREATE TABLE [dbo].[SynchronizationLogError] (
     [Dt] DATETIME NOT NULL,
     [ErrorMessage] VARCHAR(1000) NULL
 );
+
+-- A dataset's changes uploaded from a laptop; ProcessedDt stays NULL until they are applied.
+CREATE TABLE [dbo].[LaptopDiffgram] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [DatasetNm] VARCHAR(100) NOT NULL,
+    [DatasetVersion] VARCHAR(20) NOT NULL,
+    [Diffgram] VARBINARY(MAX) NOT NULL,
+    [LaptopMachNm] VARCHAR(50) NULL,
+    [FFIDGrouping] INT NULL,
+    [LS_ID] UNIQUEIDENTIFIER NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ProcessedDt] DATETIME NULL,
+    [UpdateDt] DATETIME NOT NULL
+);
