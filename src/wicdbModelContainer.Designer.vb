@@ -9,6 +9,12 @@ Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+#Region "EDM Relationship Metadata"
+
+<Assembly: EdmRelationshipAttribute("Model", "FK_EBTMessageLogResponse_EBTMessageLog", "EBTMessageLog", System.Data.Metadata.Edm.RelationshipMultiplicity.One, GetType(EBTMessageLogEntity), "EBTMessageLogResponse", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(EBTMessageLogResponseEntity), True)>
+
+#End Region
 
 Public Class WICEntities
     Inherits Global.System.Data.Objects.ObjectContext

@@ -461,3 +461,66 @@ CREATE TABLE [dbo].[BatchLog] (
     [SortOrder] ROWVERSION,
     [GroupId] UNIQUEIDENTIFIER NULL
 );
+
+CREATE TABLE [dbo].[EBTMessageTypeCode] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [EBTMessageTypeCd] VARCHAR(10) NOT NULL,
+    [EBTMessageTypeDc] VARCHAR(100) NOT NULL,
+    [MessageQueryIn] BIT NOT NULL,
+    [MessageResendIn] BIT NOT NULL,
+    [DisplaySeqNr] SMALLINT NOT NULL,
+    [Status] CHAR(1) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[EBTMessageLog] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [Incf_ID] UNIQUEIDENTIFIER NOT NULL,
+    [EconomicUnitNr] BIGINT NOT NULL DEFAULT (0),
+    [EBTMessageTypeCd] VARCHAR(10) NOT NULL,
+    [EBTMessageDt] DATETIMEOFFSET NOT NULL,
+    [EBTMessageContentsXML] NVARCHAR(MAX) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);
+
+CREATE TABLE [dbo].[EBTMessageLogResponse] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [EBTML_ID] UNIQUEIDENTIFIER NOT NULL CONSTRAINT [FK_EBTMessageLogResponse_EBTMessageLog] REFERENCES [EBTMessageLog] ([ID]),
+    [ResendDt] DATETIMEOFFSET NULL,
+    [DispositionDt] DATETIMEOFFSET NOT NULL,
+    [DispositionCd] VARCHAR(10) NOT NULL,
+    [DispositionText] VARCHAR(255) NOT NULL DEFAULT (''),
+    [EBTHostReturnCd] VARCHAR(10) NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [EBTMessageResponseContentsXML] NVARCHAR(MAX) NULL
+);
+
+-- Each message log with each of its responses and its type code's description.
+CREATE VIEW [dbo].[vw_GetSAEBTMessageLogs] AS
+SELECT l.ID, l.EBTMessageContentsXML, l.EBTMessageDt, l.EBTMessageTypeCd, l.Incf_ID, l.InsertDt, l.InsertStfpID, l.EconomicUnitNr,
+       r.DispositionText, t.EBTMessageTypeDc, r.DispositionDt, r.DispositionCd, r.EBTMessageResponseContentsXML, r.ID AS EMLR_ID
+FROM [dbo].[EBTMessageLog] l
+INNER JOIN [dbo].[EBTMessageLogResponse] r ON r.EBTML_ID = l.ID
+INNER JOIN [dbo].[EBTMessageTypeCode] t ON t.EBTMessageTypeCd = l.EBTMessageTypeCd;
+
+CREATE TABLE [dbo].[EBTOnlineFileSequence] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [BatchCd] VARCHAR(50) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL,
+    [ModifyStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [ModifyDt] DATETIME NOT NULL,
+    [NextID] INT NOT NULL
+);
+
+CREATE TABLE [dbo].[UniqueRedemptionTransaction] (
+    [ID] UNIQUEIDENTIFIER NOT NULL PRIMARY KEY,
+    [IDFromHost] VARCHAR(50) NOT NULL,
+    [TransactionTypeCd] VARCHAR(10) NOT NULL,
+    [FileName] VARCHAR(255) NOT NULL,
+    [InsertStfpID] UNIQUEIDENTIFIER NOT NULL,
+    [InsertDt] DATETIME NOT NULL
+);

@@ -9,7 +9,7 @@ End Class
 
 ''' <summary>
 ''' Only the rewrites that the project's statements need: dbo prefixes, N'...', TOP, GETDATE,
-''' DATEADD, DATEDIFF, CAST/CONVERT to date, ISNULL, SCOPE_IDENTITY, INSERT without INTO.
+''' DATEADD, DATEDIFF, CAST/CONVERT to date, ISNULL, SCOPE_IDENTITY, INSERT without INTO, DELETE without FROM.
 ''' </summary>
 Public NotInheritable Class TSqlTranslator
     Private Const Mark As Char = ChrW(1)
@@ -102,6 +102,7 @@ Public NotInheritable Class TSqlTranslator
     Private Shared Function Rewrite(sql As String) As String
         sql = Regex.Replace(sql, "(\[dbo\]|\bdbo)\s*\.\s*", "", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "^\s*DELETE\s+(?!FROM\b)", "DELETE FROM ", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "@@ROWCOUNT", "changes()", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
         sql = RewriteCalls(sql)

@@ -22,6 +22,7 @@ Public Module Db
             Dim started As New SqlServerStandIn.TdsServer(Port, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database"))
             started.Start()
             ApplySettings()
+            EntityFrameworkResources.EntityFrameworkResources.Register()
             Return started
         End Function)
 
