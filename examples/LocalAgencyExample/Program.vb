@@ -1,5 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 ''' <summary>Saves a local agency with a clinic through the library's datasets, loads them back and prints them.</summary>
 Module Program
     Sub Main()

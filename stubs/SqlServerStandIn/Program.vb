@@ -1,5 +1,4 @@
 ' Stand-in for SQL Server: starts the TDS server from the command line.
-Imports System.Threading
 
 Public Module Program
     ''' <summary>Usage: SqlServerStandIn.exe [port] [schema folder]. The port defaults to 14330, the folder to Database beside the program.</summary>

@@ -1,7 +1,4 @@
 ' Stand-in for SQL Server: one database (catalog) held in SQLite, created from its schema file.
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 ''' <summary>An error that reaches the client as a TDS ERROR token, and so as a SqlException.</summary>
 Public Class StandInError

@@ -1,5 +1,4 @@
 ' Stand-in for SQL Server: rewrites the T-SQL that the project sends into SQLite's dialect.
-Imports System.Text.RegularExpressions
 
 ''' <summary>One statement in SQLite's dialect and the @parameters it names.</summary>
 Public Class TranslatedStatement

@@ -1,7 +1,4 @@
 ' Stand-in for SQL Server: listens on 127.0.0.1 and serves each connection on its own thread.
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Public Class TdsServer
     Private ReadOnly _listener As TcpListener

@@ -1,5 +1,4 @@
 ' Stand-in for SQL Server: the TDS 7.4 conversation with one client connection.
-Imports System.Threading
 
 Public Class TdsSession
     Private Const DoneMore As Integer = &H1

@@ -1,5 +1,4 @@
 ' Stand-in for SQL Server: the TDS types it reads from parameters and writes in results.
-Imports System.Numerics
 
 ''' <summary>A TDS TYPE_INFO: the type byte, its length, precision, scale and collation.</summary>
 Public Class TdsType

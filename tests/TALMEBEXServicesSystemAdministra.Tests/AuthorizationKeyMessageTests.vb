@@ -1,5 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 Public Class AuthorizationKeyMessageTests
     <Fact>
     Public Sub GivesTheKeyOfAnAllowedClinicAndTheReasonOtherwise()

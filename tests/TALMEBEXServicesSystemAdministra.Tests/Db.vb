@@ -1,8 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Configuration
-Imports System.IO
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,5 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 Public Class LocalAgenciesTests
     ''' <summary>Puts in an agency, with plain SQL, and gives its ID.</summary>
     Public Shared Function AddAgency(ffId As Short, name As String) As Guid

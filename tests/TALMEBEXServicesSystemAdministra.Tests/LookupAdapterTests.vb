@@ -1,13 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-Imports TALMEBEX.Services.SystemAdministration.Datasets.AdminUtilityDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.ClinicSearchResultsDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.ErrorMessagesDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.PeerGroupReadOnlyDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.SystemParametersTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.UIImagesDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.UITemplatesDatasetTableAdapters
-Imports TALMEBEX.Services.SystemAdministration.Datasets.ZipCodeLookUpDatasetTableAdapters
-
 ''' <summary>The adapters whose DataSet classes were missing: each reads its rows and saves a change.</summary>
 Public Class LookupAdapterTests
     Public Sub New()

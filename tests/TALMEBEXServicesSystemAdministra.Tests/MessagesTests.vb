@@ -1,5 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 Public Class MessagesTests
     Public Sub New()
         Db.EnsureStarted()

@@ -1,5 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 Public Class SyncAndBatchLogTests
     Public Sub New()
         Db.EnsureStarted()

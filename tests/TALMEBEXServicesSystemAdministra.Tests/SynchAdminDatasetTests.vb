@@ -1,6 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-Imports TALMEBEX.Services.SystemAdministration.Datasets.SynchAdminDatasetTableAdapters
-
 Public Class SynchAdminDatasetTests
     Public Sub New()
         Db.EnsureStarted()

@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-
 Public Class SystemAdminUtilityDataTests
     Private ReadOnly helper As New SystemAdminUtilityData()
 

@@ -1,6 +1,3 @@
-Imports TALMEBEX.Services.SystemAdministration.Datasets
-Imports TALMEBEX.Services.SystemAdministration.Datasets.UserDatasetTableAdapters
-
 Public Class UserDatasetTests
     Public Sub New()
         Db.EnsureStarted()
