@@ -52,19 +52,13 @@ Public Class SqlCatalog
         Me.Name = name
         _connection = New SqliteConnection("Data Source=:memory:")
         _connection.Open()
-        Using pragma As SqliteCommand = _connection.CreateCommand()
-            pragma.CommandText = "PRAGMA foreign_keys = ON"
-            pragma.ExecuteNonQuery()
-        End Using
+        RunNative("PRAGMA foreign_keys = ON")
         For Each statement As TranslatedStatement In TSqlTranslator.TranslateSchema(File.ReadAllText(schemaFile))
-            Using command As SqliteCommand = _connection.CreateCommand()
-                command.CommandText = statement.Sql
-                command.ExecuteNonQuery()
-            End Using
+            RunNative(statement.Sql)
         Next
     End Sub
 
-    ''' <summary>Runs a T-SQL batch with its parameters (names with their @) and gives each statement's result.</summary>
+    ''' <summary>Runs a T-SQL batch with its parameters (names with their @, compared without case) and gives each statement's result.</summary>
     Public Function Run(sql As String, parameters As IDictionary(Of String, Object)) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
         For Each statement As TranslatedStatement In TSqlTranslator.Translate(sql)
@@ -77,9 +71,9 @@ Public Class SqlCatalog
         Using command As SqliteCommand = _connection.CreateCommand()
             command.CommandText = statement.Sql
             For Each name As String In statement.ParameterNames
-                Dim key As String = parameters.Keys.FirstOrDefault(Function(k) String.Equals(k, name, StringComparison.OrdinalIgnoreCase))
-                If key Is Nothing Then Throw New StandInError(137, "Must declare the scalar variable """ & name & """.")
-                command.Parameters.Add(New SqliteParameter(name, ToStored(parameters(key))))
+                Dim value As Object = Nothing
+                If Not parameters.TryGetValue(name, value) Then Throw New StandInError(137, "Must declare the scalar variable """ & name & """.")
+                command.Parameters.Add(New SqliteParameter(name, ToStored(value)))
             Next
             Dim verb As String = Regex.Match(statement.Sql, "^\s*(\w+)").Groups(1).Value.ToUpperInvariant()
             Try
@@ -237,10 +231,10 @@ Public Class SqlCatalog
         End Select
     End Function
 
-    ''' <summary>Starts, commits or rolls back a transaction on this catalog.</summary>
-    Public Sub Transaction(verb As String)
+    ''' <summary>Runs a statement already in SQLite's dialect: the schema, a pragma, BEGIN, COMMIT or ROLLBACK.</summary>
+    Public Sub RunNative(sql As String)
         Using command As SqliteCommand = _connection.CreateCommand()
-            command.CommandText = verb
+            command.CommandText = sql
             command.ExecuteNonQuery()
         End Using
     End Sub

@@ -44,7 +44,7 @@ Public Class TdsSession
             Loop
         Finally
             If _inTransaction Then
-                _catalog.Transaction("ROLLBACK")
+                _catalog.RunNative("ROLLBACK")
                 Monitor.Exit(_server.Lock)
             End If
         End Try
@@ -180,7 +180,7 @@ Public Class TdsSession
     Private Sub Batch(r As TdsReader, reply As TdsWriter)
         SkipAllHeaders(r)
         Dim sql As String = r.ReadUnicode(r.Remaining \ 2)
-        Dim results As List(Of StatementResult) = _catalog.Run(sql, New Dictionary(Of String, Object))
+        Dim results As List(Of StatementResult) = _catalog.Run(sql, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase))
         WriteResults(reply, results, TokenDone, True)
     End Sub
 
@@ -261,7 +261,7 @@ Public Class TdsSession
         Dim descriptor As Byte() = BitConverter.GetBytes(1L)
         Select Case request
             Case 5
-                _catalog.Transaction("BEGIN")
+                _catalog.RunNative("BEGIN")
                 Monitor.Enter(_server.Lock)
                 _inTransaction = True
                 WriteEnvChange(reply, 8, Sub(w)
@@ -269,7 +269,7 @@ Public Class TdsSession
                                              w.WriteBytes(descriptor)
                                          End Sub, Sub(w) w.WriteByte(0))
             Case 7, 8
-                _catalog.Transaction(If(request = 7, "COMMIT", "ROLLBACK"))
+                _catalog.RunNative(If(request = 7, "COMMIT", "ROLLBACK"))
                 If _inTransaction Then Monitor.Exit(_server.Lock)
                 _inTransaction = False
                 WriteEnvChange(reply, CByte(If(request = 7, 9, 10)), Sub(w) w.WriteByte(0), Sub(w)
