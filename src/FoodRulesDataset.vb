@@ -60,12 +60,16 @@ Partial Class FoodRulesDataset
         FoodRuleAdpt.Update(rows)
 
         ' Inserts and updates run parent first, so a new food rule exists before the product and
-        ' profile rows that carry its ID in FDR_ID.
+        ' profile link rows that carry its ID in FDR_ID, and a new participant profile exists
+        ' before the link rows that carry its ID in PPro_ID.
         rows = FoodRule.Select(Nothing, Nothing, Data.DataViewRowState.Added Or Data.DataViewRowState.ModifiedCurrent)
         FoodRuleAdpt.Update(rows)
 
         rows = FoodRuleProd.Select(Nothing, Nothing, Data.DataViewRowState.Added Or Data.DataViewRowState.ModifiedCurrent)
         FoodRuleProdAdpt.Update(rows)
+
+        rows = ParticipantProfile.Select(Nothing, Nothing, Data.DataViewRowState.Added Or Data.DataViewRowState.ModifiedCurrent)
+        partProfileAdpt.Update(rows)
 
         rows = FoodRulePartProfile.Select(Nothing, Nothing, Data.DataViewRowState.Added Or Data.DataViewRowState.ModifiedCurrent)
         foodRulePartProfileAdpt.Update(rows)
@@ -73,9 +77,6 @@ Partial Class FoodRulesDataset
         ' Profile deletions run only after the link rows that reference them by PPro_ID were
         ' deleted above.
         rows = ParticipantProfile.Select(Nothing, Nothing, Data.DataViewRowState.Deleted)
-        partProfileAdpt.Update(rows)
-
-        rows = ParticipantProfile.Select(Nothing, Nothing, Data.DataViewRowState.Added Or Data.DataViewRowState.ModifiedCurrent)
         partProfileAdpt.Update(rows)
 
     End Sub

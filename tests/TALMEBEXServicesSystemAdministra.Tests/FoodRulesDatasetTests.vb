@@ -9,9 +9,6 @@ Public Class FoodRulesDatasetTests
         Db.Execute(Db.Wic, "INSERT INTO ProductCategory (ID, FC_ID, Name, SubCategoryNr, CategoryNr) VALUES (@p0, @p1, 'Milk', 2, 1)", category, Guid.NewGuid())
         Dim ds As New FoodRulesDataset()
         Dim profile As FoodRulesDataset.ParticipantProfileRow = ds.ParticipantProfile.AddParticipantProfileRow(Guid.NewGuid(), "INFT", True, False, False, False, 0, 6, False, Guid.NewGuid(), "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
-        ds.SaveFoodRulesDataset()
-        ds.AcceptChanges()
-
         Dim rule As FoodRulesDataset.FoodRuleRow = ds.FoodRule.AddFoodRuleRow(Guid.NewGuid(), "Infant formula", 9.5D, 6.25D, 3.12345D, "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
         Dim product As Guid = ds.FoodRuleProd.AddFoodRuleProdRow(Guid.NewGuid(), rule, Guid.NewGuid(), 1.5D, Db.Staff, DateTime.Now).ID
         Dim link As Guid = ds.FoodRulePartProfile.AddFoodRulePartProfileRow(Guid.NewGuid(), rule, profile, "A", Db.Staff, DateTime.Now).ID
