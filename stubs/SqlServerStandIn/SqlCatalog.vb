@@ -190,7 +190,8 @@ Public Class SqlCatalog
                 Return If(type.TypeId = TdsType.DateN, d.Date, d)
             Case TdsType.DateTimeOffsetN
                 If TypeOf value Is DateTime Then Return New DateTimeOffset(CDate(value))
-                Return DateTimeOffset.Parse(Convert.ToString(value, Invariant), Invariant)
+                Dim stored As DateTimeOffset = DateTimeOffset.Parse(Convert.ToString(value, Invariant), Invariant, DateTimeStyles.AssumeUniversal)
+                Return New DateTimeOffset(stored.DateTime.Ticks, TimeSpan.Zero).ToOffset(stored.Offset.Negate())
             Case TdsType.TimeN
                 If TypeOf value Is DateTime Then Return CDate(value).TimeOfDay
                 Return TimeSpan.Parse(Convert.ToString(value, Invariant), Invariant)
@@ -204,13 +205,20 @@ Public Class SqlCatalog
         End Select
     End Function
 
-    ''' <summary>The form a client's value is stored and compared in: text for dates and GUIDs, 0/1 for bits.</summary>
+    ''' <summary>
+    ''' The form a client's value is stored and compared in: text for dates and GUIDs, 0/1 for bits.
+    ''' A datetimeoffset is its UTC clock, so that comparisons, MAX and ORDER BY follow the instant and
+    ''' a datetime compares with it as +00:00; a non-zero offset follows with its sign turned, so that
+    ''' SQLite's date functions read the value's own clock back (CAST(x AS date) as SQL Server gives it).
+    ''' </summary>
     Public Shared Function ToStored(value As Object) As Object
         Select Case True
             Case value Is Nothing : Return DBNull.Value
             Case TypeOf value Is Guid : Return value.ToString()
             Case TypeOf value Is DateTime : Return CDate(value).ToString(DateFormat, Invariant)
-            Case TypeOf value Is DateTimeOffset : Return CType(value, DateTimeOffset).ToString(DateFormat & " zzz", Invariant)
+            Case TypeOf value Is DateTimeOffset
+                Dim o As DateTimeOffset = CType(value, DateTimeOffset)
+                Return o.UtcDateTime.ToString(DateFormat, Invariant) & If(o.Offset = TimeSpan.Zero, "", New DateTimeOffset(o.UtcDateTime.Ticks, o.Offset.Negate()).ToString(" zzz", Invariant))
             Case TypeOf value Is TimeSpan : Return CType(value, TimeSpan).ToString("c", Invariant)
             Case TypeOf value Is Boolean : Return If(CBool(value), 1L, 0L)
             Case TypeOf value Is Decimal, TypeOf value Is Single : Return Convert.ToDouble(value, Invariant)

@@ -27,12 +27,16 @@ Public Class MessagesTests
         Dim expired As Guid = AddMessage(ds, "Expired", -3).ID
         Dim open As Messages.MessageRow = AddMessage(ds, "Open", 2)
         Dim endless As Guid = AddMessage(ds, "Endless", Nothing).ID
+        ' Its clock reads yesterday 01:00, but at +05:00 it expired before yesterday began (+00:00).
+        Dim expiredByOffset As Messages.MessageRow = AddMessage(ds, "Expired at +05:00", Nothing)
+        expiredByOffset.ExpirationDt = New DateTimeOffset(DateTime.Today.AddDays(-1).Ticks, TimeSpan.Zero).AddHours(-4).ToOffset(TimeSpan.FromHours(5))
         ds.SaveMessagesDataset()
         ds.AcceptChanges()
 
         Dim loaded As New Messages()
         Assert.Same(loaded, loaded.GetMessagesDataset())
         Assert.Null(loaded.Message.FindByID(expired))
+        Assert.Null(loaded.Message.FindByID(expiredByOffset.ID))
         Assert.NotNull(loaded.Message.FindByID(open.ID))
         Assert.True(loaded.Message.FindByID(endless).IsExpirationDtNull())
 

@@ -64,6 +64,8 @@ Public Class UserDatasetTests
         records.Insert(recordId, staff, New DateTime(2026, 5, 1), "ENGL", Nothing, Nothing, "555", "1234567", "CELL", Nothing, Nothing, Nothing, "Town", "54321", Nothing, Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
         Dim detailId As Guid = Guid.NewGuid()
         details.Insert(detailId, recordId, New DateTime(2026, 5, 2), Nothing, Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
+        ' An hour before the record above, though at +14:00 its clock reads later.
+        AddCounselorRecord(staff, New DateTimeOffset(New DateTime(2026, 5, 1)).AddHours(-1).ToOffset(TimeSpan.FromHours(14)))
 
         Dim ds As New UserDataset()
         records.GetBFPeerCounselor(ds.BFPC, staff)

@@ -5,12 +5,15 @@ Public Class WICEntitiesTests
 
     <Fact>
     Public Sub QueriesTheEntitySetsTheViewAndTheAssociation()
-        Dim log As Guid = Guid.NewGuid(), response As Guid = Guid.NewGuid()
+        Dim log As Guid = Guid.NewGuid(), response As Guid = Guid.NewGuid(), incident As Guid = Guid.NewGuid()
+        Dim since As DateTimeOffset = DateTimeOffset.Now.AddHours(-1)
         Db.Execute(Db.Wic, "INSERT INTO EBTMessageTypeCode (ID, EBTMessageTypeCd, EBTMessageTypeDc, MessageQueryIn, MessageResendIn, DisplaySeqNr, Status, InsertStfpID, InsertDt) VALUES " &
                    "(@p0, 'BALQ', 'Balance query', 1, 0, 2, 'A', @p2, GETDATE()), (@p1, 'BENA', 'Benefit add', 0, 1, 1, 'A', @p2, GETDATE()), (@p3, 'OLDX', 'Retired', 0, 0, 0, 'I', @p2, GETDATE())",
                    Guid.NewGuid(), Guid.NewGuid(), Db.Staff, Guid.NewGuid())
-        Db.Execute(Db.Wic, "INSERT INTO EBTMessageLog (ID, Incf_ID, EconomicUnitNr, EBTMessageTypeCd, EBTMessageDt, EBTMessageContentsXML, InsertStfpID, InsertDt) VALUES (@p0, @p1, 9876543210123, 'BENA', @p2, '<add/>', @p3, GETDATE())",
-                   log, Guid.NewGuid(), DateTimeOffset.Now, Db.Staff)
+        Dim addLog As String = "INSERT INTO EBTMessageLog (ID, Incf_ID, EconomicUnitNr, EBTMessageTypeCd, EBTMessageDt, EBTMessageContentsXML, InsertStfpID, InsertDt) VALUES (@p0, @p1, 9876543210123, 'BENA', @p2, '<add/>', @p3, GETDATE())"
+        Db.Execute(Db.Wic, addLog, log, incident, DateTimeOffset.Now, Db.Staff)
+        ' Half an hour before "since", though at +14:00 its clock reads later.
+        Db.Execute(Db.Wic, addLog, Guid.NewGuid(), incident, since.AddMinutes(-30).ToOffset(TimeSpan.FromHours(14)), Db.Staff)
         Db.Execute(Db.Wic, "INSERT INTO EBTMessageLogResponse (ID, EBTML_ID, DispositionDt, DispositionCd, DispositionText, InsertStfpID, InsertDt) VALUES (@p0, @p1, @p2, 'OK', 'Accepted', @p3, GETDATE())",
                    response, log, DateTimeOffset.Now, Db.Staff)
         Db.Execute(Db.Wic, "INSERT INTO EBTOnlineFileSequence (ID, BatchCd, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, NextID) VALUES (@p0, 'QUERY-BATCH', @p1, GETDATE(), @p1, GETDATE(), 41)", Guid.NewGuid(), Db.Staff)
@@ -27,7 +30,8 @@ Public Class WICEntitiesTests
             Assert.Equal(9876543210123L, view.EconomicUnitNr)
             Assert.Equal("Accepted", view.DispositionText)
 
-            Dim entity As EBTMessageLogEntity = context.EBTMessageLogEntities.Single(Function(l) l.ID = log)
+            Dim entity As EBTMessageLogEntity = context.EBTMessageLogEntities.Single(Function(l) l.Incf_ID = incident AndAlso l.EBTMessageDt > since)
+            Assert.Equal(log, entity.ID)
             Assert.Equal({response}, entity.EBTMessageLogResponses.Select(Function(r) r.ID).ToArray())
             Assert.Same(entity, entity.EBTMessageLogResponses.Single().EBTMessageLog)
         End Using
