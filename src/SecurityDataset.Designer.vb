@@ -577,22 +577,6 @@ Partial Public Class SecurityDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddSecurityRoleRow(ByVal row As SecurityRoleRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddSecurityRoleRow(ByVal ID As Global.System.Guid, ByVal Name As String, ByVal Status As String, ByVal InsertStfpID As Global.System.Guid, ByVal InsertDt As Date, ByVal ModifyStfpID As Global.System.Guid, ByVal ModifyDt As Date) As SecurityRoleRow
-            Dim rowSecurityRoleRow As SecurityRoleRow = CType(Me.NewRow,SecurityRoleRow)
-            Dim columnValuesArray() As Object = New Object() {ID, Name, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt}
-            rowSecurityRoleRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSecurityRoleRow)
-            Return rowSecurityRoleRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindByID(ByVal ID As Global.System.Guid) As SecurityRoleRow
             Return CType(Me.Rows.Find(New Object() {ID}),SecurityRoleRow)
         End Function
@@ -655,12 +639,6 @@ Partial Public Class SecurityDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewSecurityRoleRow() As SecurityRoleRow
-            Return CType(Me.NewRow,SecurityRoleRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SecurityRoleRow(builder)
         End Function
@@ -705,12 +683,6 @@ Partial Public Class SecurityDataset
             If (Not (Me.SecurityRoleRowDeletingEvent) Is Nothing) Then
                 RaiseEvent SecurityRoleRowDeleting(Me, New SecurityRoleRowChangeEvent(CType(e.Row,SecurityRoleRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveSecurityRoleRow(ByVal row As SecurityRoleRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

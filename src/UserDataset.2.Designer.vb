@@ -348,22 +348,6 @@ Partial Public Class UserDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddStaffPersonRow(ByVal row As StaffPersonRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddStaffPersonRow(ByVal ID As Global.System.Guid, ByVal UserID As String, ByVal FirstName As String, ByVal MiddleInitial As String, ByVal LastName As String, ByVal LastNameSuffix As String, ByVal EmailAddress As String, ByVal JobTitleCd As String, ByVal StaffTypeCd As String, ByVal EncrAppPassword As String, ByVal PWLockedIn As Boolean, ByVal LogonAttemptsNr As Short, ByVal PrevPassword1 As String, ByVal PrevPassword2 As String, ByVal PrevPassword3 As String, ByVal PWResetIn As Boolean, ByVal Status As String, ByVal InsertStfpID As Global.System.Guid, ByVal InsertDt As Date, ByVal ModifyStfpID As Global.System.Guid, ByVal ModifyDt As Date, ByVal CacheNr As Byte, ByVal UpdateStfpId As Global.System.Guid, ByVal PWExpirationDt As Global.System.DateTimeOffset, ByVal LastLogonDt As Global.System.DateTimeOffset, ByVal LastPWChgDt As Global.System.DateTimeOffset, ByVal UpdateDt As Global.System.DateTimeOffset) As StaffPersonRow
-            Dim rowStaffPersonRow As StaffPersonRow = CType(Me.NewRow,StaffPersonRow)
-            Dim columnValuesArray() As Object = New Object() {ID, UserID, FirstName, MiddleInitial, LastName, LastNameSuffix, EmailAddress, JobTitleCd, StaffTypeCd, EncrAppPassword, PWLockedIn, LogonAttemptsNr, PrevPassword1, PrevPassword2, PrevPassword3, PWResetIn, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, CacheNr, UpdateStfpId, PWExpirationDt, LastLogonDt, LastPWChgDt, UpdateDt}
-            rowStaffPersonRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowStaffPersonRow)
-            Return rowStaffPersonRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindByID(ByVal ID As Global.System.Guid) As StaffPersonRow
             Return CType(Me.Rows.Find(New Object() {ID}),StaffPersonRow)
         End Function

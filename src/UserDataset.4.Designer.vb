@@ -642,22 +642,6 @@ Partial Public Class UserDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddAvailableRoleRow(ByVal row As AvailableRoleRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddAvailableRoleRow(ByVal ID As Global.System.Guid, ByVal Name As String, ByVal Status As String, ByVal InsertStfpID As Global.System.Guid, ByVal InsertDt As Date, ByVal ModifyStfpID As Global.System.Guid, ByVal ModifyDt As Date) As AvailableRoleRow
-            Dim rowAvailableRoleRow As AvailableRoleRow = CType(Me.NewRow,AvailableRoleRow)
-            Dim columnValuesArray() As Object = New Object() {ID, Name, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt}
-            rowAvailableRoleRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAvailableRoleRow)
-            Return rowAvailableRoleRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function FindByID(ByVal ID As Global.System.Guid) As AvailableRoleRow
             Return CType(Me.Rows.Find(New Object() {ID}),AvailableRoleRow)
         End Function
@@ -720,12 +704,6 @@ Partial Public Class UserDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAvailableRoleRow() As AvailableRoleRow
-            Return CType(Me.NewRow,AvailableRoleRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AvailableRoleRow(builder)
         End Function
@@ -770,12 +748,6 @@ Partial Public Class UserDataset
             If (Not (Me.AvailableRoleRowDeletingEvent) Is Nothing) Then
                 RaiseEvent AvailableRoleRowDeleting(Me, New AvailableRoleRowChangeEvent(CType(e.Row,AvailableRoleRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAvailableRoleRow(ByVal row As AvailableRoleRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -51,10 +51,10 @@ Public Class SecurityDatasetTests
         Dim permissionRow As SecurityDataset.SecurityUnitPermissionRow = roleRow.GetSecurityUnitPermissionRows().Single()
         Assert.Equal(permission, permissionRow.ID)
         Assert.True(permissionRow.ClinicEditIn)
-        Assert.True(permissionRow.IsClinicViewInNull())
+        Assert.True(IsDBNull(permissionRow("ClinicViewIn")))
         Assert.Same(roleRow, permissionRow.SecurityRoleRow)
         Assert.Equal({"Ann"}, roleRow.GetSecurityUserRows().Select(Function(u) u.FirstName))
-        Assert.True(ds.SecurityUser.FindByIDRole_ID(staff, role).IsMiddleInitialNull())
+        Assert.True(IsDBNull(ds.SecurityUser.FindByIDRole_ID(staff, role)("MiddleInitial")))
         Assert.Equal("Certification unit", ds.SecurityUnit.FindByID(unit)("Name"))
 
         Dim filled As New SecurityDataset()
@@ -67,7 +67,7 @@ Public Class SecurityDatasetTests
     Public Sub SavesParentsFirstChangesAndDeletesChildrenFirst()
         Dim unit As Guid = AddUnit("Reports unit", 4)
         Dim ds As New SecurityDataset()
-        Dim role As SecurityDataset.SecurityRoleRow = ds.SecurityRole.AddSecurityRoleRow(Guid.NewGuid(), "Supervisor", "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
+        Dim role As SecurityDataset.SecurityRoleRow = CType(ds.SecurityRole.Rows.Add(Guid.NewGuid(), "Supervisor", "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now), SecurityDataset.SecurityRoleRow)
         Dim flags As Boolean() = Enumerable.Repeat(True, 21).ToArray()
         For i As Integer = 1 To 2
             ds.SecurityUnitPermission.AddSecurityUnitPermissionRow(Guid.NewGuid(), unit, role, flags(0), flags(1), flags(2), flags(3), flags(4), flags(5), flags(6), flags(7), flags(8), flags(9), flags(10), flags(11), flags(12), flags(13),

@@ -40,7 +40,7 @@ Public Class UserDatasetTests
         Assert.Equal(role, ds.ClinicStaffRole.Single().Role_ID)
         Assert.Equal(clinicStaff, ds.ClinicStaffRole.Single().ClinicStaffRow.ID)
         Assert.Equal(latest, person.GetBFPCRows().Single().ID)
-        Assert.Equal(active, ds.BFPC.Single().GetBFPCDetailRows().Single()("ID"))
+        Assert.Equal(active, ds.BFPC.Single().GetChildRows("FK_BFPeerCounselorDetail_BFPeerCounselor").Single()("ID"))
         Assert.Equal(0, ds.AvailableRole.Count)
 
         Dim filled As New UserDataset()
@@ -52,7 +52,7 @@ Public Class UserDatasetTests
         Assert.Equal(0, newUser.StaffPerson.Count + newUser.ClinicStaff.Count + newUser.ClinicStaffRole.Count + newUser.BFPC.Count + newUser.BFPCDetail.Count)
         Assert.NotNull(newUser.AvailableRole.FindByID(role))
         Assert.Null(newUser.AvailableRole.FindByID(retired))
-        Assert.Equal("CERT", newUser.AvailableRole.FindByID(role).GetAvailableRoleUnitRows().Single()("BusinessServiceCd"))
+        Assert.Equal("CERT", newUser.AvailableRole.FindByID(role).GetChildRows("AvailableRole_AvailableRoleUnit").Single()("BusinessServiceCd"))
     End Sub
 
     <Fact>
@@ -73,7 +73,7 @@ Public Class UserDatasetTests
         details.GetBFPCDetail(ds.BFPCDetail, staff)
         Assert.Equal(detailId, ds.BFPCDetail.Single()("ID"))
 
-        Dim newer As UserDataset.BFPCRow = ds.BFPC.AddBFPCRow(Guid.NewGuid(), ds.StaffPerson.AddStaffPersonRow(staff, "paula", "Paula", Nothing, "Peer", Nothing, Nothing, Nothing, Nothing, "x", False, 0, Nothing, Nothing, Nothing, False, "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now, 0, Guid.Empty, DateTimeOffset.Now, DateTimeOffset.Now, DateTimeOffset.Now, DateTimeOffset.Now),
+        Dim newer As UserDataset.BFPCRow = ds.BFPC.AddBFPCRow(Guid.NewGuid(), CType(ds.StaffPerson.Rows.Add(staff, "paula", "Paula", Nothing, "Peer", Nothing, Nothing, Nothing, Nothing, "x", False, 0, Nothing, Nothing, Nothing, False, "A", Db.Staff, DateTime.Now, Db.Staff, DateTime.Now, 0, Guid.Empty, DateTimeOffset.Now, DateTimeOffset.Now, DateTimeOffset.Now, DateTimeOffset.Now), UserDataset.StaffPersonRow),
                                                             DateTimeOffset.Now, "SPAN", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "12345", Nothing, Db.Staff, DateTime.Now, Db.Staff, DateTime.Now)
         ds.BFPCDetail.Rows(0)("DeactivationDt") = DateTimeOffset.Now
         Assert.Equal(1, records.Update(ds.BFPC.Select(Nothing, Nothing, DataViewRowState.Added)))
