@@ -140,12 +140,8 @@ Public Class SqlCatalog
             Case "DATETIMEOFFSET" : Return New TdsType(TdsType.DateTimeOffsetN, 0, 0, 7)
             Case "DATETIME", "DATETIME2", "SMALLDATETIME" : Return New TdsType(TdsType.DateTime2N, 0, 0, 7)
             Case "DATE" : Return New TdsType(TdsType.DateN, 3)
-            Case "TIME" : Return New TdsType(TdsType.TimeN, 0, 0, 7)
             Case "DECIMAL", "NUMERIC"
                 Return New TdsType(TdsType.DecimalN, 17, CByte(If(sizes.Success, CInt(sizes.Value), 18)), CByte(If(m.Groups(5).Success, CInt(m.Groups(5).Value), 0)))
-            Case "MONEY" : Return New TdsType(TdsType.DecimalN, 17, 19, 4)
-            Case "SMALLMONEY" : Return New TdsType(TdsType.DecimalN, 17, 10, 4)
-            Case "FLOAT", "REAL", "DOUBLE" : Return New TdsType(TdsType.FltN, 8)
             Case "BINARY", "VARBINARY", "IMAGE", "BLOB", "TIMESTAMP", "ROWVERSION" : Return TdsType.ForBinary(False)
             Case Else : Return TdsType.ForString(False)
         End Select
@@ -192,9 +188,6 @@ Public Class SqlCatalog
                 If TypeOf value Is DateTime Then Return New DateTimeOffset(CDate(value))
                 Dim stored As DateTimeOffset = DateTimeOffset.Parse(Convert.ToString(value, Invariant), Invariant, DateTimeStyles.AssumeUniversal)
                 Return New DateTimeOffset(stored.DateTime.Ticks, TimeSpan.Zero).ToOffset(stored.Offset.Negate())
-            Case TdsType.TimeN
-                If TypeOf value Is DateTime Then Return CDate(value).TimeOfDay
-                Return TimeSpan.Parse(Convert.ToString(value, Invariant), Invariant)
             Case TdsType.BigVarBinary
                 If TypeOf value Is Byte() Then Return value
                 Return Encoding.UTF8.GetBytes(Convert.ToString(value, Invariant))
@@ -219,7 +212,6 @@ Public Class SqlCatalog
             Case TypeOf value Is DateTimeOffset
                 Dim o As DateTimeOffset = CType(value, DateTimeOffset)
                 Return o.UtcDateTime.ToString(DateFormat, Invariant) & If(o.Offset = TimeSpan.Zero, "", New DateTimeOffset(o.UtcDateTime.Ticks, o.Offset.Negate()).ToString(" zzz", Invariant))
-            Case TypeOf value Is TimeSpan : Return CType(value, TimeSpan).ToString("c", Invariant)
             Case TypeOf value Is Boolean : Return If(CBool(value), 1L, 0L)
             Case TypeOf value Is Decimal, TypeOf value Is Single : Return Convert.ToDouble(value, Invariant)
             Case TypeOf value Is Byte, TypeOf value Is Short, TypeOf value Is Integer : Return Convert.ToInt64(value, Invariant)

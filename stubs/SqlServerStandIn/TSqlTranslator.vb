@@ -8,11 +8,11 @@ End Class
 
 ''' <summary>
 ''' Only the rewrites that the project's statements need: dbo prefixes, N'...', TOP, GETDATE,
-''' DATEADD, DATEDIFF, CAST/CONVERT to date, ISNULL, SCOPE_IDENTITY, INSERT without INTO, DELETE without FROM.
+''' DATEADD, DATEDIFF in seconds, CAST/CONVERT to date, SCOPE_IDENTITY, INSERT without INTO, DELETE without FROM.
 ''' </summary>
 Public NotInheritable Class TSqlTranslator
     Private Const Mark As Char = ChrW(1)
-    Private Shared ReadOnly Functions As New Regex("\b(GETDATE|GETUTCDATE|DATEADD|DATEDIFF|CAST|CONVERT|ISNULL|SCOPE_IDENTITY|LEN)\s*\(", RegexOptions.IgnoreCase)
+    Private Shared ReadOnly Functions As New Regex("\b(GETDATE|DATEADD|DATEDIFF|CAST|CONVERT|SCOPE_IDENTITY)\s*\(", RegexOptions.IgnoreCase)
     Private Shared ReadOnly Top As New Regex("\bSELECT(\s+DISTINCT)?\s+TOP\s*(\(\s*[^)]+\)|\d+)", RegexOptions.IgnoreCase)
     Private Const Now As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
 
@@ -102,8 +102,6 @@ Public NotInheritable Class TSqlTranslator
         sql = Regex.Replace(sql, "(\[dbo\]|\bdbo)\s*\.\s*", "", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "^\s*DELETE\s+(?!FROM\b)", "DELETE FROM ", RegexOptions.IgnoreCase)
-        sql = Regex.Replace(sql, "@@ROWCOUNT", "changes()", RegexOptions.IgnoreCase)
-        sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
         sql = RewriteCalls(sql)
         Return RewriteTop(sql)
     End Function
@@ -153,28 +151,11 @@ Public NotInheritable Class TSqlTranslator
     Private Shared Function RewriteCall(name As String, args As List(Of String)) As String
         Select Case name
             Case "GETDATE" : Return Now
-            Case "GETUTCDATE" : Return "strftime('%Y-%m-%d %H:%M:%f','now')"
             Case "SCOPE_IDENTITY" : Return "last_insert_rowid()"
-            Case "ISNULL" : Return "IFNULL(" & String.Join(",", args) & ")"
-            Case "LEN" : Return "LENGTH(RTRIM(" & args(0) & "))"
             Case "DATEADD"
-                Dim amount As String = "(" & args(1) & ")"
-                Dim unit As String = DateUnit(args(0))
-                If unit = "weeks" Then
-                    amount = "(" & amount & "*7)"
-                    unit = "days"
-                End If
-                Return "strftime('%Y-%m-%d %H:%M:%f'," & args(2) & "," & amount & "||' " & unit & "')"
-            Case "DATEDIFF"
-                Dim a As String = args(1), b As String = args(2)
-                Select Case DateUnit(args(0))
-                    Case "years" : Return "(CAST(strftime('%Y'," & b & ") AS INTEGER)-CAST(strftime('%Y'," & a & ") AS INTEGER))"
-                    Case "months" : Return "((CAST(strftime('%Y'," & b & ") AS INTEGER)*12+CAST(strftime('%m'," & b & ") AS INTEGER))-(CAST(strftime('%Y'," & a & ") AS INTEGER)*12+CAST(strftime('%m'," & a & ") AS INTEGER)))"
-                    Case "days" : Return "CAST(julianday(date(" & b & "))-julianday(date(" & a & ")) AS INTEGER)"
-                    Case "hours" : Return "(CAST(strftime('%s'," & b & ") AS INTEGER)/3600-CAST(strftime('%s'," & a & ") AS INTEGER)/3600)"
-                    Case "minutes" : Return "(CAST(strftime('%s'," & b & ") AS INTEGER)/60-CAST(strftime('%s'," & a & ") AS INTEGER)/60)"
-                    Case Else : Return "(CAST(strftime('%s'," & b & ") AS INTEGER)-CAST(strftime('%s'," & a & ") AS INTEGER))"
-                End Select
+                Return "strftime('%Y-%m-%d %H:%M:%f'," & args(2) & ",(" & args(1) & ")||' " & DateUnit(args(0)) & "')"
+            Case "DATEDIFF" ' in seconds, the only unit the project asks for
+                Return "(CAST(strftime('%s'," & args(2) & ") AS INTEGER)-CAST(strftime('%s'," & args(1) & ") AS INTEGER))"
             Case "CAST"
                 Dim m As Match = Regex.Match(args(0), "^(.*)\s+AS\s+([\w\s(),]+)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
                 Return CastTo(m.Groups(1).Value, m.Groups(2).Value.Trim(), Nothing)
@@ -199,12 +180,7 @@ Public NotInheritable Class TSqlTranslator
 
     Private Shared Function DateUnit(unit As String) As String
         Select Case unit.Trim().ToLowerInvariant()
-            Case "year", "yy", "yyyy" : Return "years"
-            Case "month", "mm", "m" : Return "months"
-            Case "week", "wk", "ww" : Return "weeks"
             Case "day", "dd", "d", "dy", "y" : Return "days"
-            Case "hour", "hh" : Return "hours"
-            Case "minute", "mi", "n" : Return "minutes"
             Case Else : Return "seconds"
         End Select
     End Function

@@ -5,14 +5,12 @@ Public Class TdsType
     Public Const GuidType As Byte = &H24
     Public Const IntN As Byte = &H26
     Public Const DateN As Byte = &H28
-    Public Const TimeN As Byte = &H29
     Public Const DateTime2N As Byte = &H2A
     Public Const DateTimeOffsetN As Byte = &H2B
     Public Const BitN As Byte = &H68
     Public Const DecimalN As Byte = &H6A
     Public Const NumericN As Byte = &H6C
     Public Const FltN As Byte = &H6D
-    Public Const MoneyN As Byte = &H6E
     Public Const DateTimeN As Byte = &H6F
     Public Const BigVarBinary As Byte = &HA5
     Public Const BigVarChar As Byte = &HA7
@@ -20,10 +18,7 @@ Public Class TdsType
     Public Const BigChar As Byte = &HAF
     Public Const NVarChar As Byte = &HE7
     Public Const NChar As Byte = &HEF
-    Public Const Image As Byte = &H22
     Public Const Text As Byte = &H23
-    Public Const NText As Byte = &H63
-    Public Const Xml As Byte = &HF1
     Public Const PlpLength As Integer = &HFFFF
 
     ''' <summary>SQL_Latin1_General_CP1_CI_AS: LCID 0x0409, case-insensitive, sort id 52.</summary>
@@ -56,25 +51,6 @@ Public Class TdsType
         Return New TdsType(BigVarBinary, If(isLong, PlpLength, 8000))
     End Function
 
-    ''' <summary>The type for a value of a .NET type, as results and output parameters carry it.</summary>
-    Public Shared Function ForValue(value As Object) As TdsType
-        Select Case True
-            Case TypeOf value Is Guid : Return New TdsType(GuidType, 16)
-            Case TypeOf value Is Boolean : Return New TdsType(BitN, 1)
-            Case TypeOf value Is Byte : Return New TdsType(IntN, 1)
-            Case TypeOf value Is Short : Return New TdsType(IntN, 2)
-            Case TypeOf value Is Integer : Return New TdsType(IntN, 4)
-            Case TypeOf value Is Long : Return New TdsType(IntN, 8)
-            Case TypeOf value Is Decimal : Return New TdsType(DecimalN, 17, 38, CByte(Decimal.GetBits(CDec(value))(3) >> 16 And &HFF))
-            Case TypeOf value Is Double, TypeOf value Is Single : Return New TdsType(FltN, 8)
-            Case TypeOf value Is DateTime : Return New TdsType(DateTime2N, 0, 0, 7)
-            Case TypeOf value Is DateTimeOffset : Return New TdsType(DateTimeOffsetN, 0, 0, 7)
-            Case TypeOf value Is TimeSpan : Return New TdsType(TimeN, 0, 0, 7)
-            Case TypeOf value Is Byte() : Return ForBinary(CType(value, Byte()).Length > 8000)
-            Case Else : Return ForString(value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso CStr(value).Length > 4000)
-        End Select
-    End Function
-
     ''' <summary>The type this stand-in writes back for a type a client declared.</summary>
     Public Function Canonical() As TdsType
         Select Case TypeId
@@ -84,13 +60,13 @@ Public Class TdsType
             Case &H7F : Return New TdsType(IntN, 8)
             Case &H32 : Return New TdsType(BitN, 1)
             Case &H3B, &H3E : Return New TdsType(FltN, 8)
-            Case &H3C, &H7A, MoneyN : Return New TdsType(DecimalN, 17, 19, 4)
+            Case &H3C, &H7A : Return New TdsType(DecimalN, 17, 19, 4)
             Case &H3A, &H3D, DateTimeN : Return New TdsType(DateTime2N, 0, 0, 7)
             Case IntN, BitN, GuidType, DateN : Return New TdsType(TypeId, Length)
             Case FltN : Return New TdsType(FltN, 8)
             Case DecimalN, NumericN : Return New TdsType(DecimalN, 17, Precision, Scale)
-            Case TimeN, DateTime2N, DateTimeOffsetN : Return New TdsType(TypeId, 0, 0, 7)
-            Case BigVarBinary, BigBinary, Image : Return ForBinary(Length = PlpLength OrElse Length > 8000)
+            Case DateTime2N, DateTimeOffsetN : Return New TdsType(TypeId, 0, 0, 7)
+            Case BigVarBinary, BigBinary : Return ForBinary(Length = PlpLength OrElse Length > 8000)
             Case Else : Return ForString(Length = PlpLength OrElse Length > 8000)
         End Select
     End Function
@@ -103,7 +79,7 @@ Public Class TdsType
             Return t
         End If
         Select Case t.TypeId
-            Case IntN, BitN, FltN, MoneyN, DateTimeN, GuidType
+            Case IntN, BitN, FltN, DateTimeN, GuidType
                 t.Length = r.ReadByte()
             Case DecimalN, NumericN
                 t.Length = r.ReadByte()
@@ -111,25 +87,16 @@ Public Class TdsType
                 t.Scale = r.ReadByte()
             Case DateN
                 t.Length = 3
-            Case TimeN, DateTime2N, DateTimeOffsetN
+            Case DateTime2N, DateTimeOffsetN
                 t.Scale = r.ReadByte()
             Case BigVarChar, BigChar, NVarChar, NChar
                 t.Length = r.ReadUInt16()
                 r.ReadBytes(5)
             Case BigVarBinary, BigBinary
                 t.Length = r.ReadUInt16()
-            Case Text, NText
+            Case Text
                 t.Length = r.ReadInt32()
                 r.ReadBytes(5)
-            Case Image
-                t.Length = r.ReadInt32()
-            Case Xml
-                t.Length = PlpLength
-                If r.ReadByte() <> 0 Then
-                    r.ReadBVarChar()
-                    r.ReadBVarChar()
-                    r.ReadUnicode(r.ReadUInt16())
-                End If
             Case Else
                 Throw New NotSupportedException("TDS type 0x" & t.TypeId.ToString("X2") & " is not supported by the stand-in.")
         End Select
@@ -138,7 +105,7 @@ Public Class TdsType
 
     Private ReadOnly Property IsUnicode As Boolean
         Get
-            Return TypeId = NVarChar OrElse TypeId = NChar OrElse TypeId = NText OrElse TypeId = Xml
+            Return TypeId = NVarChar OrElse TypeId = NChar
         End Get
     End Property
 
@@ -156,14 +123,14 @@ Public Class TdsType
             Return If(TypeId = &H1F, DBNull.Value, Decode(TypeId, bytes))
         End If
         Select Case TypeId
-            Case BigVarChar, BigChar, NVarChar, NChar, BigVarBinary, BigBinary, Xml
+            Case BigVarChar, BigChar, NVarChar, NChar, BigVarBinary, BigBinary
                 If Length = PlpLength Then
                     bytes = ReadPlp(r)
                 Else
                     Dim size As Integer = r.ReadUInt16()
                     bytes = If(size = &HFFFF, Nothing, r.ReadBytes(size))
                 End If
-            Case Text, NText, Image
+            Case Text
                 Dim size As Integer = r.ReadInt32()
                 bytes = If(size = -1, Nothing, r.ReadBytes(size))
             Case Else
@@ -174,7 +141,7 @@ Public Class TdsType
         If IsCharacter Then
             Return If(IsUnicode, Encoding.Unicode.GetString(bytes), Encoding.GetEncoding(1252).GetString(bytes))
         End If
-        If TypeId = BigVarBinary OrElse TypeId = BigBinary OrElse TypeId = Image Then Return bytes
+        If TypeId = BigVarBinary OrElse TypeId = BigBinary Then Return bytes
         Return Decode(TypeId, bytes)
     End Function
 
@@ -210,7 +177,7 @@ Public Class TdsType
                 Return b(0) <> 0
             Case &H3B, &H3E, FltN
                 Return If(b.Length = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
-            Case &H3C, &H7A, MoneyN
+            Case &H3C, &H7A
                 Dim money As Long = If(b.Length = 4, BitConverter.ToInt32(b, 0),
                     (CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4))
                 Return money / 10000D
@@ -227,8 +194,6 @@ Public Class TdsType
                 Return New Decimal(parts(0), parts(1), parts(2), b(0) = 0, Scale)
             Case DateN
                 Return DateBase.AddDays(ToLong(b, 0, 3))
-            Case TimeN
-                Return New TimeSpan(ScaleTicks(ToLong(b, 0, b.Length)))
             Case DateTime2N
                 Return DateBase.AddDays(ToLong(b, b.Length - 3, 3)).AddTicks(ScaleTicks(ToLong(b, 0, b.Length - 3)))
             Case Else ' DateTimeOffsetN
@@ -252,7 +217,7 @@ Public Class TdsType
                 w.WriteByte(17)
                 w.WriteByte(Precision)
                 w.WriteByte(Scale)
-            Case TimeN, DateTime2N, DateTimeOffsetN
+            Case DateTime2N, DateTimeOffsetN
                 w.WriteByte(Scale)
             Case NVarChar
                 w.WriteUInt16(Length)
@@ -262,7 +227,7 @@ Public Class TdsType
         End Select
     End Sub
 
-    ''' <summary>Writes one value of a type made by ForValue or Canonical.</summary>
+    ''' <summary>Writes one value of a type made by Canonical or a result column's type.</summary>
     Public Sub WriteValue(w As TdsWriter, value As Object)
         Dim isNull As Boolean = value Is Nothing OrElse IsDBNull(value)
         Select Case TypeId
@@ -316,9 +281,6 @@ Public Class TdsType
             Case DateN
                 w.WriteByte(3)
                 w.WritePartial(CType(value, DateTime).Date.Subtract(DateBase).Days, 3)
-            Case TimeN
-                w.WriteByte(5)
-                w.WritePartial(CType(value, TimeSpan).Ticks, 5)
             Case DateTime2N
                 Dim d As DateTime = CType(value, DateTime)
                 w.WriteByte(8)
