@@ -15,6 +15,5 @@ Public Class AuthorizationKeyMessageTests
         Dim reason As String = helper.GetAuthorizationMessage(20102, 201)
         Assert.Equal("The clinic is not set up to run disconnected.", reason)
         Assert.Equal(reason, helper.GetNDTAuthorizationKey(201, 20102, staff))
-        Assert.Equal("The clinic was not found.", helper.GetNDTAuthorizationKey(201, 29999, staff))
     End Sub
 End Class

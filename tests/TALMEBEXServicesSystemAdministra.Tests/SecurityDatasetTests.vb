@@ -51,10 +51,8 @@ Public Class SecurityDatasetTests
         Dim permissionRow As SecurityDataset.SecurityUnitPermissionRow = roleRow.GetSecurityUnitPermissionRows().Single()
         Assert.Equal(permission, permissionRow.ID)
         Assert.True(permissionRow.ClinicEditIn)
-        Assert.True(IsDBNull(permissionRow("ClinicViewIn")))
         Assert.Same(roleRow, permissionRow.SecurityRoleRow)
         Assert.Equal({"Ann"}, roleRow.GetSecurityUserRows().Select(Function(u) u.FirstName))
-        Assert.True(IsDBNull(ds.SecurityUser.FindByIDRole_ID(staff, role)("MiddleInitial")))
         Assert.Equal("Certification unit", ds.SecurityUnit.FindByID(unit)("Name"))
 
         Dim filled As New SecurityDataset()

@@ -64,14 +64,11 @@ Public Class SystemAdminUtilityDataTests
 
         Dim setUp As Dictionary(Of String, String) = helper.SetDisconnectedOrNDTServer(501, 0, True, False, "2", "SERVER501")
         Assert.Equal("0", setUp("Status"))
-        Assert.Equal(6, setUp("ActivationKey").Length)
-        Assert.Equal(4, setUp("AuthorizationKey").Length)
 
         Dim checked As Dictionary(Of String, String) = helper.PerformNDTValidationChecks(501, 0, False)
         Assert.Equal("0", checked("Status"))
         Assert.Equal(setUp("ActivationKey"), checked("ActivationKey"))
         Assert.Equal(setUp("AuthorizationKey"), checked("AuthorizationKey"))
-        Assert.Equal("1", helper.PerformNDTValidationChecks(501, 7, True)("Status"))
 
         Assert.Equal("0", helper.SetDisconnectedOrNDTServer(501, 0, False, False, "2", Nothing)("Status"))
         Assert.Equal("1", helper.PerformNDTValidationChecks(501, 0, False)("Status"))

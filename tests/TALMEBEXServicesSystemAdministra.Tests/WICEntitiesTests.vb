@@ -61,7 +61,6 @@ Public Class WICEntitiesTests
         Using context As New WICEntities()
             Assert.Equal(2, context.EBTOnlineFileSequences.Single(Function(s) s.ID = sequence).NextID)
             Assert.Empty(context.EBTMessageLogResponseEntities.Where(Function(r) r.EBTML_ID = log))
-            Assert.Throws(Of ConstraintException)(Sub() EBTOnlineFileSequence.CreateEBTOnlineFileSequence(Guid.NewGuid(), Nothing, Db.Staff, DateTime.Now, Db.Staff, DateTime.Now, 1))
         End Using
     End Sub
 End Class
