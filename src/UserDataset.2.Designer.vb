@@ -397,7 +397,8 @@ Partial Public Class UserDataset
             Me.columnLastPWChgDt = MyBase.Columns("LastPWChgDt")
             Me.columnUpdateDt = MyBase.Columns("UpdateDt")
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)

@@ -101,8 +101,7 @@ Namespace ClinicsDatasetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [FamilyClinic] ([ID], [Cln_ID], [BFam_ID], [InsertStfpID], [InsertDt"& _ 
                 "], [ModifyStfpID], [ModifyDt], [EffectiveDt], [EndDt]) VALUES (@ID, @Cln_ID, @BF"& _ 
                 "am_ID, @InsertStfpID, @InsertDt, @ModifyStfpID, @ModifyDt, @EffectiveDt, @EndDt)"& _ 
-                ";
-SELECT ID, Cln_ID, BFam_ID, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, E"& _ 
+                ";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID, Cln_ID, BFam_ID, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, E"& _ 
                 "ffectiveDt, EndDt FROM FamilyClinic WHERE (ID = @ID)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -119,8 +118,7 @@ SELECT ID, Cln_ID, BFam_ID, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, E"& 
             Me._adapter.UpdateCommand.CommandText = "UPDATE [FamilyClinic] SET [ID] = @ID, [Cln_ID] = @Cln_ID, [BFam_ID] = @BFam_ID, "& _ 
                 "[InsertStfpID] = @InsertStfpID, [InsertDt] = @InsertDt, [ModifyStfpID] = @Modify"& _ 
                 "StfpID, [ModifyDt] = @ModifyDt, [EffectiveDt] = @EffectiveDt, [EndDt] = @EndDt W"& _ 
-                "HERE (([ID] = @Original_ID));
-SELECT ID, Cln_ID, BFam_ID, InsertStfpID, InsertD"& _ 
+                "HERE (([ID] = @Original_ID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID, Cln_ID, BFam_ID, InsertStfpID, InsertD"& _ 
                 "t, ModifyStfpID, ModifyDt, EffectiveDt, EndDt FROM FamilyClinic WHERE (ID = @ID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

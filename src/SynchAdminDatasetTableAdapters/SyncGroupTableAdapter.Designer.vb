@@ -96,8 +96,7 @@ Namespace SynchAdminDatasetTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [SyncGroup] ([ID], [FFLocalAgencyID], [InsertDt], [Status], [FFClini"& _ 
-                "cID]) VALUES (@ID, @FFLocalAgencyID, @InsertDt, @Status, @FFClinicID);
-SELECT I"& _ 
+                "cID]) VALUES (@ID, @FFLocalAgencyID, @InsertDt, @Status, @FFClinicID);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT I"& _ 
                 "D, FFLocalAgencyID, InsertDt, Status, GroupID, FFClinicID FROM SyncGroup WHERE ("& _ 
                 "GroupID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
@@ -110,8 +109,7 @@ SELECT I"& _
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [SyncGroup] SET [ID] = @ID, [FFLocalAgencyID] = @FFLocalAgencyID, [Insert"& _ 
                 "Dt] = @InsertDt, [Status] = @Status, [FFClinicID] = @FFClinicID WHERE (([ID] = @"& _ 
-                "Original_ID));
-SELECT ID, FFLocalAgencyID, InsertDt, Status, GroupID, FFClinicI"& _ 
+                "Original_ID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID, FFLocalAgencyID, InsertDt, Status, GroupID, FFClinicI"& _ 
                 "D FROM SyncGroup WHERE (ID = @ID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
