@@ -185,7 +185,6 @@ Public Class SqlCatalog
                 Dim d As DateTime = If(TypeOf value Is DateTime, CDate(value), DateTime.Parse(Convert.ToString(value, Invariant), Invariant))
                 Return If(type.TypeId = TdsType.DateN, d.Date, d)
             Case TdsType.DateTimeOffsetN
-                If TypeOf value Is DateTime Then Return New DateTimeOffset(CDate(value))
                 Dim stored As DateTimeOffset = DateTimeOffset.Parse(Convert.ToString(value, Invariant), Invariant, DateTimeStyles.AssumeUniversal)
                 Return New DateTimeOffset(stored.DateTime.Ticks, TimeSpan.Zero).ToOffset(stored.Offset.Negate())
             Case TdsType.BigVarBinary
@@ -211,7 +210,8 @@ Public Class SqlCatalog
             Case TypeOf value Is DateTime : Return CDate(value).ToString(DateFormat, Invariant)
             Case TypeOf value Is DateTimeOffset
                 Dim o As DateTimeOffset = CType(value, DateTimeOffset)
-                Return o.UtcDateTime.ToString(DateFormat, Invariant) & If(o.Offset = TimeSpan.Zero, "", New DateTimeOffset(o.UtcDateTime.Ticks, o.Offset.Negate()).ToString(" zzz", Invariant))
+                Dim stored As New DateTimeOffset(o.UtcDateTime.Ticks, o.Offset.Negate())
+                Return stored.ToString(If(o.Offset = TimeSpan.Zero, DateFormat, DateFormat & " zzz"), Invariant)
             Case TypeOf value Is Boolean : Return If(CBool(value), 1L, 0L)
             Case TypeOf value Is Decimal, TypeOf value Is Single : Return Convert.ToDouble(value, Invariant)
             Case TypeOf value Is Byte, TypeOf value Is Short, TypeOf value Is Integer : Return Convert.ToInt64(value, Invariant)
