@@ -33,12 +33,15 @@ Public Class AuthorizationKeyMessage
         comm.Parameters("@ClinicFFID").Value = clinicFFID
         comm.Parameters("@AgencyFFID").Value = agencyFFID
 
-        conn.Open()
-        Dim readerResults As SqlDataReader = comm.ExecuteReader
-        While readerResults.Read()
-            authMessage = readerResults.Item(0).ToString
-        End While
-        conn.Close()
+        Try
+            conn.Open()
+            Dim readerResults As SqlDataReader = comm.ExecuteReader
+            While readerResults.Read()
+                authMessage = readerResults.Item(0).ToString
+            End While
+        Finally
+            conn.Close()
+        End Try
 
         Return authMessage
 
@@ -66,9 +69,12 @@ Public Class AuthorizationKeyMessage
         ' @AllowLogon is always sent as 0.
         comm.Parameters("@AllowLogon").Value = 0
 
-        conn.Open()
-        updateCacheAndAutoLogin = comm.ExecuteNonQuery
-        conn.Close()
+        Try
+            conn.Open()
+            updateCacheAndAutoLogin = comm.ExecuteNonQuery
+        Finally
+            conn.Close()
+        End Try
 
         ' ExecuteNonQuery gives -1 when the procedure reports no row counts, and that makes
         ' this False.
@@ -95,13 +101,16 @@ Public Class AuthorizationKeyMessage
         comm.Parameters("@ClinicFFID").Value = clinicFFID
         comm.Parameters("@AgencyFFID").Value = agencyFFID
 
-        conn.Open()
-        Dim readerResults As SqlDataReader = comm.ExecuteReader
-        While readerResults.Read()
-            ' The last row wins, and no rows leaves the key empty.
-            key = readerResults.Item(0).ToString
-        End While
-        conn.Close()
+        Try
+            conn.Open()
+            Dim readerResults As SqlDataReader = comm.ExecuteReader
+            While readerResults.Read()
+                ' The last row wins, and no rows leaves the key empty.
+                key = readerResults.Item(0).ToString
+            End While
+        Finally
+            conn.Close()
+        End Try
 
         Return key
     End Function
