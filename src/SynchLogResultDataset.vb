@@ -10,8 +10,7 @@ Partial Class SynchLogResultDataset
         adapterDetail.Fill(SynchronizationLogDetail)
 
         Dim adapterOpenClinic As New OpenClinicTableAdapter
-        ' Both dates must be set here, because .Value throws on Nothing.
-        adapterOpenClinic.GetOpenClinics(OpenClinic, CStr(startdt.Value), CStr(endDt.Value))
+        adapterOpenClinic.GetOpenClinics(OpenClinic, startdt, endDt)
 
     End Sub
 

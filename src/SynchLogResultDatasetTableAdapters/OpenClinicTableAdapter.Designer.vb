@@ -111,17 +111,17 @@ Namespace SynchLogResultDatasetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function GetOpenClinics(ByVal dataTable As SynchLogResultDataset.OpenClinicDataTable, ByVal startDt As String, ByVal endDt As String) As Integer
+        Public Overloads Overridable Function GetOpenClinics(ByVal dataTable As SynchLogResultDataset.OpenClinicDataTable, ByVal startDt As Global.System.Nullable(Of Date), ByVal endDt As Global.System.Nullable(Of Date)) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (startDt Is Nothing) Then
+            If (startDt.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(startDt.Value,Date)
+            Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(startDt,String)
             End If
-            If (endDt Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            If (endDt.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(endDt.Value,Date)
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(endDt,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear

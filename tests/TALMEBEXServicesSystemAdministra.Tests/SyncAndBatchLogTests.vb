@@ -27,6 +27,11 @@ Public Class SyncAndBatchLogTests
         Assert.Equal("Error", sessions(unfinished).GetSynchronizationLogDetailRows().Single().MessageType)
         Assert.Equal({150101}, ds.OpenClinic.Where(Function(c) c.FFLocalAgencyID = 1501).Select(Function(c) c.FFClinicID))
         Assert.DoesNotContain(outside, ds.SynchLogResult.Select(Function(r) r.LS_ID))
+
+        Dim withoutDates As New SynchLogResultDataset()
+        withoutDates.GetSynchLogResult(Nothing, Nothing)
+        Assert.Empty(withoutDates.SynchLogResult)
+        Assert.Empty(withoutDates.OpenClinic)
     End Sub
 
     <Fact>
