@@ -52,9 +52,14 @@ Public Class SystemAdminUtilityData
 		cmdInsert.Parameters("@newClinic").Value = newClinicId
 		cmdInsert.Parameters("@stfp_id").Value = stfpID
 		
-		sqlConn.Open()
-		cmdInsert.ExecuteNonQuery()
-		sqlConn.Close()
+		Try
+			sqlConn.Open()
+			cmdInsert.ExecuteNonQuery()
+		Finally
+			sqlConn.Close()
+			cmdInsert.Dispose()
+			sqlConn.Dispose()
+		End Try
 
 	End Sub
 	
@@ -327,8 +332,8 @@ Public Class SystemAdminUtilityData
             cmd.Connection = connection
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SynchronizationLog"
-            cmd.Parameters.Add("@fromDt", SqlDbType.DateTime).Value = fromDT.ToString()
-            cmd.Parameters.Add("@toDt", SqlDbType.DateTime).Value = toDt.ToString()
+            cmd.Parameters.Add("@fromDt", SqlDbType.DateTime).Value = fromDT
+            cmd.Parameters.Add("@toDt", SqlDbType.DateTime).Value = toDt
 
             sqlAdapt = New SqlClient.SqlDataAdapter(cmd)
             sqlAdapt.Fill(ds)
@@ -358,7 +363,7 @@ Public Class SystemAdminUtilityData
         If (getErrors) Then
             sql &= "SELECT Dt AS 'Date', ErrorMessage AS 'Message' FROM dbo.SynchronizationLogError WHERE LS_ID = @syncID"
         End If
-        sql &= vbCrLf & "ORDER BY Dt"
+        sql &= vbCrLf & "ORDER BY [Date]"
 
         Dim cmd As New SqlClient.SqlDataAdapter(sql, sqlConnString)
         cmd.SelectCommand.Parameters.AddWithValue("@syncID", If(syncID, String.Empty))

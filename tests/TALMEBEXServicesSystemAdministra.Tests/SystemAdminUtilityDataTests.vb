@@ -96,6 +96,10 @@ Public Class SystemAdminUtilityDataTests
         Dim ids As Guid() = summary.Rows.Cast(Of DataRow).Select(Function(r) CType(r("LS_ID"), Guid)).ToArray()
         Assert.Contains(inside, ids)
         Assert.DoesNotContain(outside, ids)
+
+        Dim withinTheSecond As Guid = AddSession(701, New DateTime(2026, 3, 11, 12, 0, 0, 250))
+        Dim upToNow As DataTable = helper.RefreshSyncList(New DateTime(2026, 3, 11), New DateTime(2026, 3, 11, 12, 0, 0, 500)).Tables("SyncSummary")
+        Assert.Contains(withinTheSecond, upToNow.Rows.Cast(Of DataRow).Select(Function(r) CType(r("LS_ID"), Guid)))
     End Sub
 
     <Fact>
