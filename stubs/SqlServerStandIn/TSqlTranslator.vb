@@ -113,18 +113,18 @@ Public NotInheritable Class TSqlTranslator
             Dim m As Match = matches(k)
             Dim count As String = m.Groups(2).Value.Trim("("c, ")"c, " "c)
             Dim depth As Integer = 0
-            Dim stop_ As Integer = sql.Length
+            Dim scopeEnd As Integer = sql.Length
             For i As Integer = m.Index + m.Length To sql.Length - 1
                 If sql(i) = "("c Then depth += 1
                 If sql(i) = ")"c Then
                     depth -= 1
                     If depth < 0 Then
-                        stop_ = i
+                        scopeEnd = i
                         Exit For
                     End If
                 End If
             Next
-            sql = sql.Substring(0, stop_).TrimEnd() & " LIMIT " & count & " " & sql.Substring(stop_)
+            sql = sql.Substring(0, scopeEnd).TrimEnd() & " LIMIT " & count & " " & sql.Substring(scopeEnd)
             sql = sql.Substring(0, m.Index) & "SELECT" & m.Groups(1).Value & sql.Substring(m.Index + m.Length)
         Next
         Return sql
